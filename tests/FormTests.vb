@@ -85,14 +85,15 @@ Public Class FormTests
         Assert.Equal(sleeper.MainModule.FileName, form.txtFileName.Text)
         Assert.Matches("^[\d,]+ KB$", form.txtFileSize.Text)
         Assert.NotEmpty(form.lsvProcessModules.Items)
-        Assert.EndsWith("/processlibrary/sleep", form.lnklblLIUtilities.Links(0).LinkData)
-        Assert.EndsWith("/processlibrary/sleep", form.mnuProcessLookupLiutilities.Tag)
+        Assert.Equal("www.liutilities.com/products/wintaskspro/processlibrary/sleep", form.lnklblLIUtilities.Links(0).LinkData)
         Assert.Equal("www.windowsstartup.com/wso/search.php?filename=sleep", form.mnuProcessLookupWindowsstartup.Tag)
         Assert.Equal("www.google.com/search?q=sleep", form.lnklblGoogle.Links(0).LinkData)
 
         ' The test host runs in Mono, whose executable is over a megabyte.
         SelectOnly(Process.GetCurrentProcess.Id)
         Assert.Matches("^[\d,]+\.\d\d MB$", form.txtFileSize.Text)
+        Assert.Equal("testhost.net48.exe", RowOf(Process.GetCurrentProcess.Id).Text)
+        Assert.Equal("www.liutilities.com/products/wintaskspro/processlibrary/testhost.net48", form.mnuProcessLookupLiutilities.Tag)
     End Sub
 
     <Fact>
