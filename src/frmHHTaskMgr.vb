@@ -8,6 +8,7 @@ Public Partial Class frmHHTaskMgr
         Dim hhfGetIcon As HHFile
 
         lsvProcesses.Items.Clear()
+        imglistProcesses.Images.Clear()
 
         For Each p In Process.GetProcesses
 
@@ -67,13 +68,14 @@ Public Partial Class frmHHTaskMgr
 
                 End Try
 
-                lvItem.SubItems(4).Text = FormatToKb(CInt(p.WorkingSet64))
+                lvItem.SubItems(4).Text = FormatToKb(p.WorkingSet64)
 
                 ' If icon extraction fails, the row stays in the list without an icon.
                 Try
                     hhfGetIcon = New HHFile
                     fIcon = hhfGetIcon.ExtractIcon(lvItem.ToolTipText.ToString, IconSize.Large)
                     imglistProcesses.Images.Add(p.Id, fIcon)
+                    fIcon.Dispose()
                     ' The row finds its icon by PID key in imglistProcesses.
                     lvItem.ImageKey = p.Id
                 Catch ex As Exception
@@ -88,8 +90,9 @@ Public Partial Class frmHHTaskMgr
         toolstplblProcessCount.Text = "Processes: " & lsvProcesses.Items.Count.ToString
 
         ' Selection is restored by position, not by PID. The list is rebuilt in enumeration order,
-        ' so the row at that index may now be a different process.
-        If CurrentItemIndex > 0 Then
+        ' so the row at that index may now be a different process. A position past the end of a
+        ' shorter list falls back to the first row.
+        If CurrentItemIndex > 0 And CurrentItemIndex < lsvProcesses.Items.Count Then
             lsvProcesses.Items(CurrentItemIndex).Selected = True
             lsvProcesses.Items(CurrentItemIndex).EnsureVisible()
         Else
@@ -144,10 +147,15 @@ Public Partial Class frmHHTaskMgr
         Dim process As Process
         Dim hhOpenContainer As HHFile
 
-        lv = Me.lsvProcesses.SelectedItems.Item(0)
-        hhOpenContainer = New HHFile
-        process = process.GetProcessById(lv.Tag)
-        hhOpenContainer.OpenContainingFolder(process.MainModule.FileName)
+        ' With no row selected, or a process that has exited, there is no file to open.
+        Try
+            lv = Me.lsvProcesses.SelectedItems.Item(0)
+            hhOpenContainer = New HHFile
+            process = process.GetProcessById(lv.Tag)
+            hhOpenContainer.OpenContainingFolder(process.MainModule.FileName)
+        Catch ex As Exception
+
+        End Try
 
     End Sub
 
@@ -158,10 +166,14 @@ Public Partial Class frmHHTaskMgr
         Dim process As Process
         Dim hhOpenProperty As HHFile
 
-        lv = Me.lsvProcesses.SelectedItems.Item(0)
-        hhOpenProperty = New HHFile
-        process = process.GetProcessById(lv.Tag)
-        hhOpenProperty.ShowPropertyPage(process.MainModule.FileName, Me.Handle)
+        Try
+            lv = Me.lsvProcesses.SelectedItems.Item(0)
+            hhOpenProperty = New HHFile
+            process = process.GetProcessById(lv.Tag)
+            hhOpenProperty.ShowPropertyPage(process.MainModule.FileName, Me.Handle)
+        Catch ex As Exception
+
+        End Try
 
     End Sub
 
@@ -215,10 +227,15 @@ Public Partial Class frmHHTaskMgr
         For Each lvItem In lsvProcesses.SelectedItems
             ' The modules list is cleared because it showed the process being killed.
             lsvProcessModules.Items.Clear()
-            P = System.Diagnostics.Process.GetProcessById(lvItem.Tag)
-            P.Kill()
-            P.Dispose()
-            lsvProcesses.Items.Remove(lvItem)
+            ' A process that can't be ended, or has already exited, keeps its row.
+            Try
+                P = System.Diagnostics.Process.GetProcessById(lvItem.Tag)
+                P.Kill()
+                P.Dispose()
+                lsvProcesses.Items.Remove(lvItem)
+            Catch ex As Exception
+
+            End Try
         Next
 
         ' Selecting the first row raises the selection event, which refills the detail panels.
@@ -281,10 +298,14 @@ Public Partial Class frmHHTaskMgr
                     Dim process As Process
                     Dim hhOpenProperty As HHFile
 
-                    lv = Me.lsvProcesses.SelectedItems.Item(0)
-                    hhOpenProperty = New HHFile
-                    process = process.GetProcessById(lv.Tag)
-                    hhOpenProperty.ShowPropertyPage(process.MainModule.FileName, Me.Handle)
+                    Try
+                        lv = Me.lsvProcesses.SelectedItems.Item(0)
+                        hhOpenProperty = New HHFile
+                        process = process.GetProcessById(lv.Tag)
+                        hhOpenProperty.ShowPropertyPage(process.MainModule.FileName, Me.Handle)
+                    Catch ex As Exception
+
+                    End Try
                     ' This stops the Enter key from also reaching the focused control.
                     e.SuppressKeyPress = True
                 End If
@@ -402,7 +423,7 @@ Public Partial Class frmHHTaskMgr
             Me.txtProductName.Text = FVI.ProductName
             Me.txtFileDescription.Text = FVI.FileDescription
             Me.txtFileVersion.Text = FVI.FileVersion
-            Me.txtFileSize.Text = FormatToKbMb(CInt(fInfo.Length))
+            Me.txtFileSize.Text = FormatToKbMb(fInfo.Length)
 
             PopulateModulesListview(e.Item.Tag)
 

@@ -6,11 +6,11 @@ Imports System.Text.RegularExpressions
 ''' </summary>
 Module modFunctions
 
-    Public Function FormatToKb(ByVal Bytes As Integer) As String
+    Public Function FormatToKb(ByVal Bytes As Long) As String
         Return Format(Bytes / 1024, "#,##0") & " KB"
     End Function
 
-    Public Function FormatToKbMb(ByVal Bytes As Integer) As String
+    Public Function FormatToKbMb(ByVal Bytes As Long) As String
         If Bytes < 1048576 Then
             Return FormatToKb(Bytes)
         End If

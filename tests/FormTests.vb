@@ -51,7 +51,7 @@ Public Class FormTests
         Assert.Equal("sleep", row.Text)
         Assert.Equal(sleeper.Id.ToString, row.SubItems(1).Text)
         sleeper.Refresh()
-        Assert.Equal(hhtaskmgr.FormatToKb(CInt(sleeper.WorkingSet64)), row.SubItems(4).Text)
+        Assert.Equal(hhtaskmgr.FormatToKb(sleeper.WorkingSet64), row.SubItems(4).Text)
         Assert.True(form.imglistProcesses.Images.ContainsKey(row.ImageKey))
         Assert.Equal("Processes: " & form.lsvProcesses.Items.Count, form.toolstplblProcessCount.Text)
         Assert.True(form.lsvProcesses.Items(0).Selected)
@@ -69,6 +69,15 @@ Public Class FormTests
         Finally
             later.Kill()
         End Try
+
+        ' With the last row selected and two processes gone, the rebuilt list is shorter.
+        form.lsvProcesses.SelectedItems.Clear()
+        form.lsvProcesses.Items(form.lsvProcesses.Items.Count - 1).Selected = True
+        sleeper.Kill()
+        sleeper.WaitForExit()
+        later.WaitForExit()
+        Raise(form, "OnKeyDown", New KeyEventArgs(Keys.F5))
+        Assert.True(form.lsvProcesses.Items(0).Selected)
     End Sub
 
     <Fact>
@@ -77,6 +86,14 @@ Public Class FormTests
         form.mnuProcessTerminate.PerformClick()
         Assert.True(sleeper.WaitForExit(5000))
         Assert.Null(RowOf(sleeper.Id))
+
+        ' A process that exited on its own is no longer there to end.
+        Dim gone As Process = Process.Start("sleep", "60")
+        Raise(form, "OnKeyDown", New KeyEventArgs(Keys.F5))
+        SelectOnly(gone.Id)
+        gone.Kill()
+        gone.WaitForExit()
+        form.mnuProcessTerminate.PerformClick()
     End Sub
 
     <Fact>
@@ -124,6 +141,13 @@ Public Class FormTests
         IO.File.WriteAllText(stubLog, "")
         Raise(form, "OnKeyDown", New KeyEventArgs(Keys.Alt Or Keys.Enter))
         AssertStubGot("shell32 ShellExecuteEx properties " & file)
+
+        ' Once the process has exited, there is no file to hand on.
+        sleeper.Kill()
+        sleeper.WaitForExit()
+        form.mnuProcessOpenContainer.PerformClick()
+        form.mnuProcessProperty.PerformClick()
+        Raise(form, "OnKeyDown", New KeyEventArgs(Keys.Alt Or Keys.Enter))
     End Sub
 
     <Fact>
