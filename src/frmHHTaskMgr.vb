@@ -14,7 +14,7 @@ Public Partial Class frmHHTaskMgr
 
             Try
                 ' Any exception while reading a process, such as access denied on MainModule,
-                ' skips that process entirely. The list and the count at 78 then hold only
+                ' skips that process entirely. The list and the process count then hold only
                 ' processes whose main module could be read.
                 lvItem = lsvProcesses.Items.Add(p.MainModule.ModuleName)
 
@@ -29,15 +29,15 @@ Public Partial Class frmHHTaskMgr
                 lvItem.SubItems(1).Text = p.Id.ToString
 
                 If p.Id = "4" Or p.Id = "0" Then
-                    ' Tag always holds the PID. The handlers at 132, 146, 198, 255 and 362 pass it
-                    ' to GetProcessById.
+                    ' Tag always holds the PID. The context menu handlers, Alt+Enter and the
+                    ' selection handler pass it to GetProcessById.
                     lvItem.Tag = p.Id
                     lvItem.ToolTipText = p.MainModule.ModuleName
 
                 Else
                     lvItem.Tag = p.Id
                     ' ToolTipText doubles as the executable path. Version info, the icon and the
-                    ' detail panel at 351 and 353 all read the file from it.
+                    ' detail panel all read the file from it.
                     lvItem.ToolTipText = p.MainModule.FileName.ToString
 
                 End If
@@ -245,7 +245,7 @@ Public Partial Class frmHHTaskMgr
 
     ''' <summary>
     ''' One handler serves all three lookup items. Their Tag URLs are set on each selection change
-    ''' at 331, 338 and 345.
+    ''' in lsvProcesses_ItemSelectionChanged.
     ''' </summary>
     Private Sub mnuProcessLookupALLClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuProcessLookupWindowsstartup.Click, mnuProcessLookupLiutilities.Click, mnuProcessLookupGoogle.Click
         Dim strWebURL As String
@@ -323,7 +323,7 @@ Public Partial Class frmHHTaskMgr
     ''' toggles the order, and a new column starts ascending.
     ''' </summary>
     Private Sub lsvProcesses_ColumnClick1(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles lsvProcesses.ColumnClick
-        ' sort coulmn when click
+        ' sort column when clicked
 
         ' The last sorted column and its sort order.
         Static sorting_column As Integer = -1
@@ -390,7 +390,7 @@ Public Partial Class frmHHTaskMgr
 
             Me.lnklblLIUtilities.Links.Clear()
             ' The link spans the whole label text. Its LinkData carries the URL that is read back
-            ' at 392.
+            ' in AllLinkLabels_LinkClicked.
             Me.lnklblLIUtilities.Links.Add(0, Me.lnklblLIUtilities.Text.Length, strWebURL)
             Me.mnuProcessLookupLiutilities.Tag = strWebURL
 
@@ -409,7 +409,7 @@ Public Partial Class frmHHTaskMgr
             Me.mnuProcessLookupGoogle.Tag = strGoogleURL
 
             Me.txtProcessDescription.Text = "Please wait while retriving data from the web..."
-            ' Navigate returns at once. The wait text stays until DocumentCompleted at 379
+            ' Navigate returns at once. The wait text stays until DocumentCompleted
             ' replaces it, and the browser control is hidden and only fetches the page.
             Me.WebBrowser.Navigate(strWebURL)
 
