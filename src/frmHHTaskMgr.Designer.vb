@@ -25,7 +25,7 @@ Partial Class frmHHTaskMgr
         Me.mnuMain = New System.Windows.Forms.MenuStrip
         Me.mnuFile = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuFileExit = New System.Windows.Forms.ToolStripMenuItem
-        Me.mnuRefresh = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnuView = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuViewRefresh = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuTools = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuToolsTaskMgr = New System.Windows.Forms.ToolStripMenuItem
@@ -99,7 +99,7 @@ Partial Class frmHHTaskMgr
         'mnuMain
         '
         Me.mnuMain.BackColor = System.Drawing.SystemColors.Control
-        Me.mnuMain.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuFile, Me.mnuRefresh, Me.mnuTools, Me.mnuHelp})
+        Me.mnuMain.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuFile, Me.mnuView, Me.mnuTools, Me.mnuHelp})
         Me.mnuMain.Location = New System.Drawing.Point(0, 0)
         Me.mnuMain.Name = "mnuMain"
         Me.mnuMain.Size = New System.Drawing.Size(917, 24)
@@ -119,12 +119,12 @@ Partial Class frmHHTaskMgr
         Me.mnuFileExit.Size = New System.Drawing.Size(103, 22)
         Me.mnuFileExit.Text = "E&xit"
         '
-        'mnuRefresh
+        'mnuView
         '
-        Me.mnuRefresh.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuViewRefresh})
-        Me.mnuRefresh.Name = "mnuRefresh"
-        Me.mnuRefresh.Size = New System.Drawing.Size(41, 20)
-        Me.mnuRefresh.Text = "View"
+        Me.mnuView.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuViewRefresh})
+        Me.mnuView.Name = "mnuView"
+        Me.mnuView.Size = New System.Drawing.Size(41, 20)
+        Me.mnuView.Text = "View"
         '
         'mnuViewRefresh
         '
@@ -596,7 +596,7 @@ Partial Class frmHHTaskMgr
     Friend WithEvents imglistProcesses As System.Windows.Forms.ImageList
     Friend WithEvents mnuMain As System.Windows.Forms.MenuStrip
     Friend WithEvents mnuFile As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents mnuRefresh As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuView As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuTools As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuHelp As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents imglistColumnSorter As System.Windows.Forms.ImageList

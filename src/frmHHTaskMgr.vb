@@ -113,18 +113,18 @@ Public Partial Class frmHHTaskMgr
         Dim Process As Process
         Process = Process.GetProcessById(ProcessID)
 
-        Dim lvProcessModulesItems As ListViewItem
+        Dim lvProcessModulesItem As ListViewItem
         Dim pModule As ProcessModule
-        Dim nd As ProcessModuleCollection
+        Dim processModules As ProcessModuleCollection
 
-        nd = Process.Modules
-        For y As Integer = 0 To nd.Count - 1
-            pModule = nd(y)
+        processModules = Process.Modules
+        For y As Integer = 0 To processModules.Count - 1
+            pModule = processModules(y)
 
-            lvProcessModulesItems = lsvProcessModules.Items.Add(pModule.FileName)
+            lvProcessModulesItem = lsvProcessModules.Items.Add(pModule.FileName)
             Try
                 ' Only the description is guarded. If it fails, the row shows the file name alone.
-                lvProcessModulesItems.SubItems.Add(pModule.FileVersionInfo.FileDescription)
+                lvProcessModulesItem.SubItems.Add(pModule.FileVersionInfo.FileDescription)
             Catch ex As Exception
 
             End Try
@@ -247,7 +247,7 @@ Public Partial Class frmHHTaskMgr
     ''' One handler serves all three lookup items. Their Tag URLs are set on each selection change
     ''' in lsvProcesses_ItemSelectionChanged.
     ''' </summary>
-    Private Sub mnuProcessLookupALLClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuProcessLookupWindowsstartup.Click, mnuProcessLookupLiutilities.Click, mnuProcessLookupGoogle.Click
+    Private Sub mnuProcessLookupAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuProcessLookupWindowsstartup.Click, mnuProcessLookupLiutilities.Click, mnuProcessLookupGoogle.Click
         Dim strWebURL As String
         strWebURL = sender.Tag
 
@@ -268,7 +268,7 @@ Public Partial Class frmHHTaskMgr
     ''' KeyPreview is True on the form, so these keys arrive here before the focused control gets
     ''' them.
     ''' </summary>
-    Private Sub frmhhtaskmgr_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmHHTaskMgr_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
         Select Case e.KeyCode
 
@@ -313,7 +313,7 @@ Public Partial Class frmHHTaskMgr
 
     End Sub
 
-    Private Sub frmhhtaskmgr_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmHHTaskMgr_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'load
         RefreshList()
     End Sub
@@ -322,7 +322,7 @@ Public Partial Class frmHHTaskMgr
     ''' The static locals keep the last column and order between clicks. Clicking the same column
     ''' toggles the order, and a new column starts ascending.
     ''' </summary>
-    Private Sub lsvProcesses_ColumnClick1(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles lsvProcesses.ColumnClick
+    Private Sub lsvProcesses_ColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles lsvProcesses.ColumnClick
         ' sort column when clicked
 
         ' The last sorted column and its sort order.
