@@ -28,7 +28,7 @@ Public Partial Class frmHHTaskMgr
                 lvItem.Text = p.MainModule.ModuleName
                 lvItem.SubItems(1).Text = p.Id.ToString
 
-                If p.Id = "4" Or p.Id = "0" Then
+                If p.Id = 4 Or p.Id = 0 Then
                     ' Tag always holds the PID. The context menu handlers, Alt+Enter and the
                     ' selection handler pass it to GetProcessById.
                     lvItem.Tag = p.Id
@@ -38,7 +38,7 @@ Public Partial Class frmHHTaskMgr
                     lvItem.Tag = p.Id
                     ' ToolTipText doubles as the executable path. Version info, the icon and the
                     ' detail panel all read the file from it.
-                    lvItem.ToolTipText = p.MainModule.FileName.ToString
+                    lvItem.ToolTipText = p.MainModule.FileName
 
                 End If
 
@@ -73,7 +73,7 @@ Public Partial Class frmHHTaskMgr
                 ' If icon extraction fails, the row stays in the list without an icon.
                 Try
                     hhfGetIcon = New HHFile
-                    fIcon = hhfGetIcon.ExtractIcon(lvItem.ToolTipText.ToString, IconSize.Large)
+                    fIcon = hhfGetIcon.ExtractIcon(lvItem.ToolTipText, IconSize.Large)
                     imglistProcesses.Images.Add(p.Id, fIcon)
                     fIcon.Dispose()
                     ' The row finds its icon by PID key in imglistProcesses.
@@ -197,16 +197,10 @@ Public Partial Class frmHHTaskMgr
 
     Private Sub mnuViewRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuViewRefresh.Click
         ' menu-view-refresh clicked
-        Dim CurrentItemIndex As Integer
         ' The index of the first selected row is passed on so the refresh can reselect that
         ' position.
         If lsvProcesses.SelectedItems.Count > 0 Then
-
-            Dim lv As ListViewItem
-            lv = lsvProcesses.SelectedItems.Item(0)
-
-            CurrentItemIndex = lv.Index
-            RefreshList(CurrentItemIndex)
+            RefreshList(lsvProcesses.SelectedItems.Item(0).Index)
         Else
             RefreshList()
         End If
@@ -222,7 +216,6 @@ Public Partial Class frmHHTaskMgr
         'right-mouse context 
         Dim lvItem As ListViewItem
         Dim P As Process
-        Dim HHTerminate As New HHFile
 
         For Each lvItem In lsvProcesses.SelectedItems
             ' The modules list is cleared because it showed the process being killed.
@@ -277,14 +270,8 @@ Public Partial Class frmHHTaskMgr
                 Application.Exit()
             Case Keys.F5
                 'Refresh button
-                Dim CurrentItemIndex As Integer
                 If lsvProcesses.SelectedItems.Count > 0 Then
-
-                    Dim lv As ListViewItem
-                    lv = lsvProcesses.SelectedItems.Item(0)
-
-                    CurrentItemIndex = lv.Index
-                    RefreshList(CurrentItemIndex)
+                    RefreshList(lsvProcesses.SelectedItems.Item(0).Index)
                 Else
                     RefreshList()
                 End If
@@ -444,7 +431,7 @@ Public Partial Class frmHHTaskMgr
 
     Private Sub WebBrowser_DocumentCompleted(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WebBrowser.DocumentCompleted
         ' webbrowser finishes
-        Me.txtProcessDescription.Text = ExtractProcessDescFromWeb(Me.WebBrowser.DocumentText.ToString)
+        Me.txtProcessDescription.Text = ExtractProcessDescFromWeb(Me.WebBrowser.DocumentText)
 
     End Sub
 
